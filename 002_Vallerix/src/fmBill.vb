@@ -21,7 +21,7 @@ Public Class fmBill
         resetForm()
         searchData("")
 
-        txtuser_name.Text = user_name
+        txtuser_name.Text = _function.user_name
         txtadmin_id.Text = user_id
 
         listDropDownSource("select cus_id,cus_name from customer order by cus_name", cbxcus_id, "--ระบุ--")

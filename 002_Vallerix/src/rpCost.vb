@@ -7,6 +7,10 @@ Public Class rpCost
     Dim Sql As String
     Dim tr As SqlTransaction
     Dim paramFilter As String
+    ''' <summary>
+    ''' Report file beside the program; RepGain sets its own.
+    ''' </summary>
+    Protected reportFile As String = "\reportCost.rdlc"
 
     Private Sub repSale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The queries below need the connection opened here.
@@ -62,7 +66,7 @@ Public Class rpCost
         ReportViewer1.ProcessingMode = ProcessingMode.Local
         ' Loads the report file from the working directory instead of the embedded report set in
         ' the designer; "DataSet1" and "paramFilter" must match names in that file.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\reportCost.rdlc"
+        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & reportFile
         ReportViewer1.LocalReport.DataSources.Clear()
         ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables("vbill")))
         Dim parameters(1) As ReportParameter
