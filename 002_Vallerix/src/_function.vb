@@ -281,7 +281,7 @@ Module _function
             ' cycles, so i 7 gives k 1 and i 12 gives k 6, reading higher digits as a count of
             ' millions.
             k = i - 6 * ((i - 1) \ 6)
-            sData = Mid$(sTemp, Len(sTemp) - i, 1)
+            sData = Mid$(pAmount.ToString, nLenNumber - i, 1)
             sTemp = ""
 
             Select Case k
