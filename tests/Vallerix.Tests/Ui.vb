@@ -32,7 +32,10 @@ Public NotInheritable Class Ui
         host = made
     End Sub
 
-    ''' <summary>Runs action on the UI thread and returns the texts of the boxes it showed.</summary>
+    ''' <summary>
+    ''' Runs action on the UI thread, closes the windows it left open and returns the texts of the
+    ''' boxes it showed.
+    ''' </summary>
     Public Shared Function Run(action As Action) As List(Of String)
         Dim failure As Exception = Nothing
         SyncLock Messages
@@ -43,6 +46,11 @@ Public NotInheritable Class Ui
                             action()
                         Catch ex As Exception
                             failure = ex
+                        Finally
+                            ' Each test starts the program afresh.
+                            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                f.Close()
+                            Next
                         End Try
                     End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
