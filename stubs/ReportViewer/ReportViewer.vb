@@ -28,7 +28,7 @@ Namespace Microsoft.Reporting.WinForms
             .Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Vertical}
         Private ReadOnly _rows As New DataGridView With {.Name = "ReportRows", .Dock = DockStyle.Fill,
             .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False,
-            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells}
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
 
         Public Property ProcessingMode As ProcessingMode
         Public Property ZoomMode As ZoomMode
