@@ -71,10 +71,6 @@ Public Module Program
 
     ''' <summary>Raises a control's event as the user's key or click would.</summary>
     Public Sub Raise(target As Control, method As String, e As EventArgs)
-        Dim t = target.GetType()
-        Do Until t.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) IsNot Nothing
-            t = t.BaseType
-        Loop
-        t.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(target, {e})
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 End Module
