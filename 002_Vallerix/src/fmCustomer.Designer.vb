@@ -257,7 +257,7 @@ Partial Class fmCustomer
         '
         Me.txtCus_name.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtCus_name.Location = New System.Drawing.Point(144, 65)
-        Me.txtCus_name.MaxLength = 100
+        Me.txtCus_name.MaxLength = 50
         Me.txtCus_name.Name = "txtCus_name"
         Me.txtCus_name.Size = New System.Drawing.Size(206, 24)
         Me.txtCus_name.TabIndex = 42
@@ -293,7 +293,7 @@ Partial Class fmCustomer
         '
         Me.txtCus_tel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtCus_tel.Location = New System.Drawing.Point(144, 123)
-        Me.txtCus_tel.MaxLength = 20
+        Me.txtCus_tel.MaxLength = 10
         Me.txtCus_tel.Name = "txtCus_tel"
         Me.txtCus_tel.Size = New System.Drawing.Size(206, 24)
         Me.txtCus_tel.TabIndex = 44

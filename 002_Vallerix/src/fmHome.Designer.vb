@@ -163,7 +163,7 @@ Partial Class fmHome
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.ClientSize = New System.Drawing.Size(992, 563)
         Me.Controls.Add(Me.userbox)
         Me.Controls.Add(Me.MenuStrip1)

@@ -117,7 +117,8 @@ Public Class DataScreenTests
                                f.btnSave.PerformClick()
                                f.txtCus_name.Text = "ฟาร์มสุขใจ"
                                f.txtCus_address.Text = "12 ถ.สุขุมวิท"
-                               f.txtCus_tel.Text = "0812345678"
+                               ' The field keeps what cus_tel nvarchar(10) holds.
+                               TypeKeys(f.txtCus_tel, "0812345678 ต่อ 12")
                                f.btnSave.PerformClick()
                                f.txtSearch.Text = "สุขใจ"
                                PressEnter(f.txtSearch)

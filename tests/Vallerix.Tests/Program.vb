@@ -51,6 +51,13 @@ Public Module Program
         Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
+    ''' <summary>Types text into a box key by key, as the user's keys would.</summary>
+    Public Sub TypeKeys(box As Control, text As String)
+        For Each c In text
+            box.GetType().GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     ''' <summary>Clicks the first row whose column holds value.</summary>
     Public Sub ClickRow(grid As DataGridView, columnName As String, value As String)
         Dim row = Column(grid, columnName).IndexOf(value)
