@@ -54,7 +54,7 @@ Public Module Program
     ''' <summary>Types text into a box key by key, as the user's keys would.</summary>
     Public Sub TypeKeys(box As Control, text As String)
         For Each c In text
-            box.GetType().GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Raise(box, "WndProc", Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero))
         Next
     End Sub
 
@@ -76,8 +76,8 @@ Public Module Program
         Return (viewer.Controls("ReportTitle").Text, viewer.Controls("ReportText").Text, rows)
     End Function
 
-    ''' <summary>Raises a control's event as the user's key or click would.</summary>
-    Public Sub Raise(target As Control, method As String, e As EventArgs)
+    ''' <summary>Raises a control's event, or hands it a window message, as the user's key or click would.</summary>
+    Public Sub Raise(target As Control, method As String, e As Object)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 End Module
