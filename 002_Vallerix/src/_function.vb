@@ -24,8 +24,11 @@ Module _function
             _conn.Open()
         End If
         Dim _sqlComm As New SqlCommand(_sql, _conn)
-        _sqlComm.ExecuteNonQuery()
-        _conn.Close()
+        Try
+            _sqlComm.ExecuteNonQuery()
+        Finally
+            _conn.Close()
+        End Try
     End Sub
 
     'ดึงค่าเดียว
@@ -58,8 +61,11 @@ Module _function
         Dim dataAdapter As SqlDataAdapter
         Dim dataTable As New DataTable
         dataAdapter = New SqlDataAdapter(_sql, _conn)
-        dataAdapter.Fill(dataTable)
-        _conn.Close()
+        Try
+            dataAdapter.Fill(dataTable)
+        Finally
+            _conn.Close()
+        End Try
         Return dataTable
     End Function
 
@@ -127,7 +133,7 @@ Module _function
     Public Function checkDataInGrid(ByVal dgd As DataGridView, ByVal columnName As String, ByVal svalue As String) As Boolean
         For i = 0 To dgd.RowCount - 1
             ' Equals matches only when the cell holds a String equal to svalue.
-            If dgd.Item(columnName, i).Value.Equals(svalue) Then
+            If Object.Equals(dgd.Item(columnName, i).Value, svalue) Then
                 Return True
             End If
         Next

@@ -9,7 +9,8 @@ Public Class fmBill
     Dim tr As SqlTransaction
     ''' <summary>
     ''' SQL filter text built by get_orders and reused by btnSave to link orders, so it must match
-    ''' the current selections when Save is pressed.
+    ''' the current selections when Save is pressed. In edit mode it names @bill_id, which each
+    ''' command that uses it supplies.
     ''' </summary>
     Dim condition As String = ""
 
@@ -147,21 +148,29 @@ Public Class fmBill
         cmd.Parameters.Add("@bill_start", SqlDbType.Date).Value = bill_start
         cmd.Parameters.Add("@bill_end", SqlDbType.Date).Value = bill_end
 
-        cmd.ExecuteNonQuery()
-        ' The two orders updates below run after this commit, on their own and outside tr.
-        tr.Commit()
+        ' The bill and the two orders updates below are one transaction; they reuse @bill_id.
+        Try
+            cmd.ExecuteNonQuery()
 
-        ' Unlinks this bill's previous orders first, so orders no longer inside the filter are
-        ' released before the current set is linked.
-        If Not String.IsNullOrEmpty(bill_id) Then
-            excecuteNonquery("UPDATE orders SET bill_id=NULL where convert(nvarchar,bill_id)='" & bill_id & "'")
-        End If
+            ' Unlinks this bill's previous orders first, so orders no longer inside the filter are
+            ' released before the current set is linked.
+            If Not String.IsNullOrEmpty(bill_id) Then
+                cmd.CommandText = "UPDATE orders SET bill_id=NULL where convert(nvarchar,bill_id)=@bill_id"
+                cmd.ExecuteNonQuery()
+            End If
 
-        If Not String.IsNullOrEmpty(bill_id) Then
-            ' Links every order matching condition. For a new bill that means only unbilled
-            ' orders; in edit mode, matching orders are linked whatever bill they had.
-            excecuteNonquery("UPDATE orders SET bill_id='" & bill_id & "' where 1=1 " & condition)
-        End If
+            If Not String.IsNullOrEmpty(bill_id) Then
+                ' Links every order matching condition: unbilled orders, and in edit mode also
+                ' this bill's own.
+                cmd.CommandText = "UPDATE orders SET bill_id=@bill_id where 1=1 " & condition
+                cmd.ExecuteNonQuery()
+            End If
+            tr.Commit()
+        Catch ex As Exception
+            tr.Rollback()
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
         frmBillorder_Load(Me, New System.EventArgs)
@@ -174,10 +183,6 @@ Public Class fmBill
             Dim bill_id As String = txtbill_id.Text.Trim
 
             If Not String.IsNullOrEmpty(bill_id) Then
-                ' Removes orders_detail rows carrying this bill_id before the bill row is deleted,
-                ' outside the transaction.
-                excecuteNonquery("delete from orders_detail where convert(nvarchar,bill_id)='" & bill_id & "' ")
-
                 If _conn.State = ConnectionState.Closed Then _conn.Open()
                 tr = _conn.BeginTransaction
                 Sql = "DELETE FROM bill WHERE bill_id=@bill_id "
@@ -187,8 +192,17 @@ Public Class fmBill
                 cmd.Transaction = tr
                 cmd.Parameters.Clear()
                 cmd.Parameters.Add("@bill_id", SqlDbType.VarChar).Value = bill_id
-                cmd.ExecuteNonQuery()
-                tr.Commit()
+                Try
+                    ' Releases the orders linked to this bill before the bill row is deleted.
+                    cmd.CommandText = "UPDATE orders SET bill_id=NULL where convert(nvarchar,bill_id)=@bill_id"
+                    cmd.ExecuteNonQuery()
+                    cmd.CommandText = Sql
+                    cmd.ExecuteNonQuery()
+                    tr.Commit()
+                Catch ex As Exception
+                    tr.Rollback()
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
 
             frmBillorder_Load(Me, New System.EventArgs)
@@ -243,8 +257,7 @@ Public Class fmBill
             dtpbill_date.Value = CDate(row("bill_date"))
             cbxcus_id.SelectedValue = row("cus_id").ToString
             cbxprodt_id.SelectedValue = row("prodt_id").ToString
-            ' Date pickers raise no get_orders here, only on CloseUp, so condition keeps the dates
-            ' that were present when the combos changed.
+            ' Each date change runs get_orders again, so condition takes the bill's own dates.
             dtpbill_start.Value = CDate(row("bill_start"))
             dtpbill_end.Value = CDate(row("bill_end"))
             ' Total shown comes from vbill, replacing whatever get_orders computed during loading.
@@ -267,11 +280,11 @@ Public Class fmBill
     Private Sub cbxcus_id_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxcus_id.SelectedIndexChanged
         get_orders()
     End Sub
-    Private Sub dtpbill_end_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpbill_end.CloseUp
+    Private Sub dtpbill_end_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpbill_end.CloseUp, dtpbill_end.ValueChanged
         get_orders()
     End Sub
 
-    Private Sub dtpbill_start_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpbill_start.CloseUp
+    Private Sub dtpbill_start_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpbill_start.CloseUp, dtpbill_start.ValueChanged
         get_orders()
     End Sub
     Private Sub get_orders()
@@ -280,7 +293,7 @@ Public Class fmBill
         If String.IsNullOrEmpty(txtMode.Text) Then
             condition = " and bill_id is null "
         Else
-            condition = ""
+            condition = " and (bill_id is null or convert(nvarchar,bill_id)=@bill_id) "
         End If
         If Not String.IsNullOrEmpty(cbxcus_id.SelectedValue) Then
             condition = condition & " and convert(varchar,cus_id)='" & cbxcus_id.SelectedValue & "' "
@@ -299,7 +312,9 @@ Public Class fmBill
         End If
 
         ' ISNULL turns an empty match into 0, so the box shows 0.00 rather than blank.
-        dt = Get_Data("select ISNULL(sum(sum_order_price),0) as sum_bill_price from vorders where 1=1 " & condition)
+        Dim da As New SqlDataAdapter("select ISNULL(sum(sum_order_price),0) as sum_bill_price from vorders where 1=1 " & condition, _conn)
+        da.SelectCommand.Parameters.AddWithValue("@bill_id", txtbill_id.Text.Trim)
+        da.Fill(dt)
         If dt.Rows.Count > 0 Then
             txtsum_bill_price.Text = FormatNumber(dt.Rows(0).Item("sum_bill_price"), 2)
         End If

@@ -49,6 +49,7 @@ Public Class fmCustomer
     End Sub
 
     Private Sub dgdData_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdData.CellClick
+        If dgdData.CurrentRow Is Nothing Then Exit Sub
         btnCancel.Enabled = True
         btnDel.Enabled = True
         txtMode.Text = "edit"
@@ -111,16 +112,21 @@ Public Class fmCustomer
 
                 tr = _conn.BeginTransaction()
                 Sql = "DELETE FROM customer WHERE cus_id=@cus_id "
-                With cmd
-                    .CommandText = Sql
-                    .CommandType = CommandType.Text
-                    .Connection = _conn
-                    .Transaction = tr
-                    .Parameters.Clear()
-                    .Parameters.Add("@cus_id", SqlDbType.Int).Value = Id
-                    .ExecuteNonQuery()
-                End With
-                tr.Commit()
+                Try
+                    With cmd
+                        .CommandText = Sql
+                        .CommandType = CommandType.Text
+                        .Connection = _conn
+                        .Transaction = tr
+                        .Parameters.Clear()
+                        .Parameters.Add("@cus_id", SqlDbType.Int).Value = Id
+                        .ExecuteNonQuery()
+                    End With
+                    tr.Commit()
+                Catch ex As Exception
+                    tr.Rollback()
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
             frmCustomer_Load(Me, New System.EventArgs)
         End If

@@ -171,49 +171,54 @@ Public Class fmOrder
             cmd.Parameters.Add("@cus_id", SqlDbType.Int).Value = cusId
             cmd.Parameters.Add("@prodt_id", SqlDbType.Int).Value = prodtId
 
-            cmd.ExecuteNonQuery()
-            tr.Commit()
+            ' Header, old lines and new lines are one transaction, committed after the last line.
+            Try
+                cmd.ExecuteNonQuery()
 
-            ''delete old detail
-            If Not String.IsNullOrEmpty(oderId) Then
-                deleteOrderDetail(oderId)
-            End If
+                ''delete old detail
+                If Not String.IsNullOrEmpty(oderId) Then
+                    deleteOrderDetail(oderId)
+                End If
 
 
-            If _conn.State = ConnectionState.Closed Then
-                _conn.Open()
-            End If
+                If _conn.State = ConnectionState.Closed Then
+                    _conn.Open()
+                End If
 
-            '---------------------orders_detail---------------------------------------------
-            Dim wHasError As Boolean = Nothing
-            For i As Integer = 0 To dgd.Rows.Count - 1
-                tr = _conn.BeginTransaction
-                Sql = "INSERT INTO orders_detail(order_id,order_item,prod_id,order_amount,order_unitprice,order_price) "
-                Sql &= "values (@order_id,@order_item,@prod_id,@order_amount,@order_unitprice,@order_price) "
+                '---------------------orders_detail---------------------------------------------
+                Dim wHasError As Boolean = Nothing
+                For i As Integer = 0 To dgd.Rows.Count - 1
+                    Sql = "INSERT INTO orders_detail(order_id,order_item,prod_id,order_amount,order_unitprice,order_price) "
+                    Sql &= "values (@order_id,@order_item,@prod_id,@order_amount,@order_unitprice,@order_price) "
 
-                cmd.CommandText = Sql
-                cmd.CommandType = CommandType.Text
-                cmd.Connection = _conn
-                cmd.Transaction = tr
+                    cmd.CommandText = Sql
+                    cmd.CommandType = CommandType.Text
+                    cmd.Connection = _conn
+                    cmd.Transaction = tr
 
-                cmd.Parameters.Clear()
-                With dgd
-                    cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = oderId
-                    ' Lines are renumbered 1, 2, 3… in grid order on every save.
-                    cmd.Parameters.Add("@order_item", SqlDbType.Int).Value = (i + 1)
-                    cmd.Parameters.Add("@prod_id", SqlDbType.Int).Value = .Item("prod_id", i).Value
-                    ' Grid values are shown with group separators, so commas are stripped before
-                    ' the decimal parameter, e.g. "1,250.00" becomes "1250.00".
-                    cmd.Parameters.Add("@order_amount", SqlDbType.Decimal).Value = .Item("order_amount", i).Value.ToString.Replace(",", String.Empty)
-                    cmd.Parameters.Add("@order_unitprice", SqlDbType.Decimal).Value = .Item("order_unitprice", i).Value.ToString.Replace(",", String.Empty)
-                    cmd.Parameters.Add("@order_price", SqlDbType.Decimal).Value = .Item("order_price", i).Value.ToString.Replace(",", String.Empty)
+                    cmd.Parameters.Clear()
+                    With dgd
+                        cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = oderId
+                        ' Lines are renumbered 1, 2, 3… in grid order on every save.
+                        cmd.Parameters.Add("@order_item", SqlDbType.Int).Value = (i + 1)
+                        cmd.Parameters.Add("@prod_id", SqlDbType.Int).Value = .Item("prod_id", i).Value
+                        ' Grid values are shown with group separators, so commas are stripped before
+                        ' the decimal parameter, e.g. "1,250.00" becomes "1250.00".
+                        cmd.Parameters.Add("@order_amount", SqlDbType.Decimal).Value = .Item("order_amount", i).Value.ToString.Replace(",", String.Empty)
+                        cmd.Parameters.Add("@order_unitprice", SqlDbType.Decimal).Value = .Item("order_unitprice", i).Value.ToString.Replace(",", String.Empty)
+                        cmd.Parameters.Add("@order_price", SqlDbType.Decimal).Value = .Item("order_price", i).Value.ToString.Replace(",", String.Empty)
 
-                    cmd.ExecuteNonQuery()
-                    tr.Commit()
+                        cmd.ExecuteNonQuery()
 
-                End With
+                    End With
 
-            Next
+                Next
+                tr.Commit()
+            Catch ex As Exception
+                tr.Rollback()
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            End Try
 
 
             MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -269,6 +274,8 @@ Public Class fmOrder
 
         Using wCmd As SqlCommand = New SqlCommand("delete from orders_detail where convert(nvarchar,order_id)=@order_id", _conn)
             wCmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = orderId
+            ' Inside btnSave's open transaction; a completed one counts as none.
+            wCmd.Transaction = tr
             wCmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -348,7 +355,7 @@ Public Class fmOrder
                 If checkDataInGrid(dgd, "prod_id", prodId) Then
 
                     For i As Integer = 0 To dgd.RowCount - 1
-                        If dgd.Item("prod_id", i).Value.Equals(prodId) Then
+                        If Object.Equals(dgd.Item("prod_id", i).Value, prodId) Then
                             dgd.Item("order_amount", i).Value = FormatNumber(amount, 2)
                             dgd.Item("order_unitprice", i).Value = FormatNumber(price, 2)
                             dgd.Item("order_price", i).Value = FormatNumber(item_total, 2)
@@ -428,6 +435,7 @@ Public Class fmOrder
     End Sub
 
     Private Sub dgd_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgd.CellClick
+        If dgd.CurrentRow Is Nothing Then Exit Sub
 
         Dim index As Integer
         index = dgd.CurrentRow.Index
@@ -455,6 +463,7 @@ Public Class fmOrder
 
 
     Private Sub dgdData_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgdData.CellClick
+        If dgdData.CurrentRow Is Nothing Then Exit Sub
         btnCancel.Enabled = True
         btnDel.Enabled = True
         btnPrint.Enabled = True

@@ -55,6 +55,7 @@ Public Class fmProduct
         End If
     End Sub
     Private Sub dgdData_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdData.CellClick
+        If dgdData.CurrentRow Is Nothing Then Exit Sub
         btnCancel.Enabled = True
         btnDel.Enabled = True
         txtMode.Text = "edit"
@@ -110,6 +111,8 @@ Public Class fmProduct
             MessageBox.Show("โปรดกรอก หน่วยนับ")
         ElseIf String.IsNullOrEmpty(prod_cost) Then
             MessageBox.Show("โปรดกรอก ต้นทุน")
+        ElseIf Not IsNumeric(prod_cost) Then
+            MessageBox.Show("โปรดกรอก ต้นทุนเป็นตัวเลข")
 
         Else
             ' The shared connection is opened only when closed and is left open afterwards.
@@ -161,9 +164,14 @@ Public Class fmProduct
                 ' parameters from being sent with the delete.
                 cmd.Parameters.Clear()
                 cmd.Parameters.Add("@prod_id", SqlDbType.VarChar).Value = prod_id
-                cmd.ExecuteNonQuery()
+                Try
+                    cmd.ExecuteNonQuery()
 
-                tr.Commit()
+                    tr.Commit()
+                Catch ex As Exception
+                    tr.Rollback()
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
             ' The form reloads after Yes even when no code was shown.
             frmProduct_Load(Me, New EventArgs())

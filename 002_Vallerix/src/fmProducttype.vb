@@ -56,6 +56,7 @@ Public Class fmProducttype
     End Sub
 
     Private Sub dgdData_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdData.CellClick
+        If dgdData.CurrentRow Is Nothing Then Exit Sub
         btnCancel.Enabled = True
         btnDel.Enabled = True
         txtMode.Text = "edit"
@@ -122,16 +123,21 @@ Public Class fmProducttype
 
                 tr = _conn.BeginTransaction()
                 Sql = "DELETE FROM producttype WHERE prodt_id=@prodt_id "
-                With cmd
-                    .CommandText = Sql
-                    .CommandType = CommandType.Text
-                    .Connection = _conn
-                    .Transaction = tr
-                    .Parameters.Clear()
-                    .Parameters.Add("@prodt_id", SqlDbType.Int).Value = Id
-                    .ExecuteNonQuery()
-                End With
-                tr.Commit()
+                Try
+                    With cmd
+                        .CommandText = Sql
+                        .CommandType = CommandType.Text
+                        .Connection = _conn
+                        .Transaction = tr
+                        .Parameters.Clear()
+                        .Parameters.Add("@prodt_id", SqlDbType.Int).Value = Id
+                        .ExecuteNonQuery()
+                    End With
+                    tr.Commit()
+                Catch ex As Exception
+                    tr.Rollback()
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
             frmProducttype_Load(Me, New System.EventArgs)
         End If

@@ -126,6 +126,7 @@ Public Class fmUser
     End Sub
 
     Private Sub dgdData_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgdData.CellClick
+        If dgdData.CurrentRow Is Nothing Then Exit Sub
         btnCancel.Enabled = True
         btnDel.Enabled = True
         txtMode.Text = "edit"
@@ -170,8 +171,13 @@ Public Class fmUser
                 cmd.Transaction = tr
                 cmd.Parameters.Clear()
                 cmd.Parameters.Add("@user_id", SqlDbType.VarChar).Value = user_id
-                cmd.ExecuteNonQuery()
-                tr.Commit()
+                Try
+                    cmd.ExecuteNonQuery()
+                    tr.Commit()
+                Catch ex As Exception
+                    tr.Rollback()
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
             Call frmAdmin_Load(Me, New System.EventArgs)
         End If

@@ -59,7 +59,6 @@ CREATE TABLE orders_detail (
     order_amount    decimal(18,2) NULL,
     order_unitprice decimal(18,2) NULL,
     order_price     decimal(18,2) NULL,
-    bill_id         nvarchar(12) NULL,
     CONSTRAINT PK_orders_detail PRIMARY KEY (order_id, order_item)
 );
 

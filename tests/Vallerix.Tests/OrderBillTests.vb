@@ -36,6 +36,14 @@ Public Class OrderBillTests
                                f.btnSave.PerformClick()
                                f.cbxcus_id.SelectedValue = "701"
                                f.btnSave.PerformClick()
+                               ' Another workstation took this number in the same second: the save
+                               ' fails, says so and changes nothing.
+                               f.txtorder_id.Text = id
+                               f.cbxcus_id.SelectedValue = "701"
+                               f.cbxprodt_id.SelectedValue = "702"
+                               f.cbxprod_id.SelectedValue = "704"
+                               Raise(f.btnAddItem, "OnClick", EventArgs.Empty)
+                               f.btnSave.PerformClick()
                                f.txtSearch.Text = id
                                PressEnter(f.txtSearch)
                                Assert.Equal({"801"}, Column(f.dgdData, "sum_order_price"))
@@ -60,6 +68,9 @@ Public Class OrderBillTests
                                Assert.DoesNotContain(id, Column(f.dgdData, "order_id"))
                                Assert.Equal("", Get_Value("select count(*) from orders_detail where order_id='" & id & "' having count(*) > 0"))
                            End Sub)
+        Assert.Equal(6, shown.Count)
+        Assert.NotEqual(Saved, shown(3))
+        shown.RemoveAt(3)
         Assert.Equal({"กรุณาระบุรายการ", "โปรดกรอก ลูกค้า", Saved, Saved, AskDelete}, shown)
     End Sub
 
@@ -81,12 +92,15 @@ Public Class OrderBillTests
                                excecuteNonquery("INSERT INTO customer(cus_id,cus_name) values (801,'ฟาร์มวัวนม')")
                                excecuteNonquery("INSERT INTO producttype(prodt_id,prodt_name) values (802,'อาหารแพะ')")
                                excecuteNonquery("INSERT INTO product(prod_id,prodt_id,prod_name,prod_price,prod_cost,prod_unit) values (803,802,'ใบกระถิน',40,25,'กก.')")
-                               For Each note In {"B-1|0|10", "B-2|0|5", "B-OLD|-10|7"}
+                               For Each note In {"B-1|0|10", "B-2|0|5", "B-OLD|-10|7", "B-3|0|3"}
                                    Dim part = note.Split("|"c)
                                    Dim day = Today.AddDays(CInt(part(1))).ToString("yyyy-MM-dd 10:00:00")
                                    excecuteNonquery("INSERT INTO orders(order_id,order_date,user_id,cus_id,prodt_id) values ('" & part(0) & "','" & day & "','U0001',801,802)")
                                    excecuteNonquery("INSERT INTO orders_detail(order_id,order_item,prod_id,order_amount,order_unitprice,order_price) values ('" & part(0) & "',1,803," & part(2) & ",40," & part(2) * 40 & ")")
                                Next
+                               ' B-3 is already on another receipt.
+                               excecuteNonquery("INSERT INTO bill(bill_id,bill_date,user_id,cus_id,prodt_id,bill_start,bill_end) values ('B-OTHER',getdate(),'U0001',801,802,getdate(),getdate())")
+                               excecuteNonquery("UPDATE orders SET bill_id='B-OTHER' where order_id='B-3'")
                                Dim home = LogIn("admin", "admin1234")
                                home.menu5.PerformClick()
                                Dim f = Screen(Of fmBill)(home)
@@ -98,6 +112,13 @@ Public Class OrderBillTests
                                f.btnSave.PerformClick()
                                Assert.Equal(id, Get_Value("select bill_id from orders where order_id='B-2'"))
                                Assert.Equal("", Get_Value("select bill_id from orders where order_id='B-OLD'"))
+                               ' Another workstation took this number in the same second: the save
+                               ' fails, says so and changes nothing.
+                               f.txtbill_id.Text = id
+                               f.cbxcus_id.SelectedValue = "801"
+                               f.cbxprodt_id.SelectedValue = "802"
+                               f.btnSave.PerformClick()
+                               Assert.Equal(id, Get_Value("select bill_id from orders where order_id='B-2'"))
                                f.txtSearch.Text = id
                                PressEnter(f.txtSearch)
                                Assert.Equal({"600"}, Column(f.dgdData, "sum_bill_price"))
@@ -108,6 +129,12 @@ Public Class OrderBillTests
                                Assert.Equal("880.00", f.txtsum_bill_price.Text)
                                f.btnSave.PerformClick()
                                Assert.Equal(id, Get_Value("select bill_id from orders where order_id='B-OLD'"))
+                               Assert.Equal("B-OTHER", Get_Value("select bill_id from orders where order_id='B-3'"))
+                               ' The pickers moved on; clicking the receipt brings back its own dates.
+                               f.dtpbill_start.Value = Today
+                               ClickRow(f.dgdData, "bill_id", id)
+                               f.btnSave.PerformClick()
+                               Assert.Equal(id, Get_Value("select bill_id from orders where order_id='B-OLD'"))
                                ClickRow(f.dgdData, "bill_id", id)
                                f.btnPrint.PerformClick()
                                Dim report = Rendered(Application.OpenForms.OfType(Of rpBill)().Single().ReportViewer1)
@@ -116,7 +143,14 @@ Public Class OrderBillTests
                                Assert.Contains(report.Rows, Function(r) r.Contains("ฟาร์มวัวนม") And r.Contains("880.00"))
                                f.btnDel.PerformClick()
                                Assert.DoesNotContain(id, Column(f.dgdData, "bill_id"))
+                               ' Its notes are free for another receipt, with their lines.
+                               Assert.Equal("", Get_Value("select bill_id from orders where order_id='B-OLD'"))
+                               Assert.Equal("280", Get_Value("select sum_order_price from vorders where order_id='B-OLD'"))
+                               Assert.Equal("B-OTHER", Get_Value("select bill_id from orders where order_id='B-3'"))
                            End Sub)
-        Assert.Equal({"โปรดกรอก ลูกค้า", Saved, Saved, AskDelete}, shown)
+        Assert.Equal(6, shown.Count)
+        Assert.NotEqual(Saved, shown(2))
+        shown.RemoveAt(2)
+        Assert.Equal({"โปรดกรอก ลูกค้า", Saved, Saved, Saved, AskDelete}, shown)
     End Sub
 End Class
