@@ -39,7 +39,11 @@ Module _function
             _conn.Open()
         End If
         Dim dataAdapter As New SqlDataAdapter(_sql, _conn)
-        dataAdapter.Fill(dataTable)
+        Try
+            dataAdapter.Fill(dataTable)
+        Finally
+            _conn.Close()
+        End Try
         ' Only the first column of the first row is returned; no rows gives "".
         If dataTable.Rows.Count > 0 Then
             Dim result As String = dataTable.Rows(0)(0).ToString()
@@ -88,7 +92,11 @@ Module _function
             _conn.Open()
         End If
         Dim dataAdapter As New SqlDataAdapter(_sql, _conn)
-        dataAdapter.Fill(dataTable)
+        Try
+            dataAdapter.Fill(dataTable)
+        Finally
+            _conn.Close()
+        End Try
         ' The query must return the current highest number in its first column; no row at all
         ' starts the count at 1.
         If dataTable.Rows.Count > 0 Then
@@ -111,7 +119,11 @@ Module _function
             _conn.Open()
         End If
         Dim dataAdapter As New SqlDataAdapter(_sql, _conn)
-        dataAdapter.Fill(dataTable)
+        Try
+            dataAdapter.Fill(dataTable)
+        Finally
+            _conn.Close()
+        End Try
         If dataTable.Rows.Count > 0 Then
             result = Integer.Parse(dataTable.Rows(0)(0).ToString()) + 1
         Else
@@ -158,7 +170,11 @@ Module _function
         End If
         Dim dataTable As New DataTable
         Dim dataAdapter As New SqlDataAdapter(_sql, _conn)
-        dataAdapter.Fill(dataTable)
+        Try
+            dataAdapter.Fill(dataTable)
+        Finally
+            _conn.Close()
+        End Try
 
         If dataTable.Rows.Count > 0 Then
             For i = 0 To dataTable.Rows.Count - 1
