@@ -48,10 +48,8 @@ Module _function
         If dataTable.Rows.Count > 0 Then
             Dim result As String = dataTable.Rows(0)(0).ToString()
             dataTable.Dispose()
-            _conn.Close()
             Return result
         Else
-            _conn.Close()
             Return ""
         End If
     End Function
@@ -105,7 +103,6 @@ Module _function
             result = "1"
         End If
         dataTable.Dispose()
-        _conn.Close()
         Return result
     End Function
 
@@ -135,7 +132,6 @@ Module _function
             orderZeo = orderZeo + "0"
         Next
         dataTable.Dispose()
-        _conn.Close()
         ' Left-pads to len digits, e.g. code "PO", len 5 and a query result of 41 give "PO00042";
         ' a longer number keeps only its last len digits.
         Return code & Right(orderZeo & result, len)
@@ -183,7 +179,6 @@ Module _function
             Next
             dataTable.Dispose()
         End If
-        _conn.Close()
 
         With cbx
             .DisplayMember = "Text"

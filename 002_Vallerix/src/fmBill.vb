@@ -186,7 +186,6 @@ Public Class fmBill
                 If _conn.State = ConnectionState.Closed Then _conn.Open()
                 tr = _conn.BeginTransaction
                 Sql = "DELETE FROM bill WHERE bill_id=@bill_id "
-                cmd.CommandText = Sql
                 cmd.CommandType = CommandType.Text
                 cmd.Connection = _conn
                 cmd.Transaction = tr

@@ -181,10 +181,6 @@ Public Class fmOrder
                 End If
 
 
-                If _conn.State = ConnectionState.Closed Then
-                    _conn.Open()
-                End If
-
                 '---------------------orders_detail---------------------------------------------
                 Dim wHasError As Boolean = Nothing
                 For i As Integer = 0 To dgd.Rows.Count - 1
