@@ -152,11 +152,11 @@ Module _function
     Public Sub listDropDownSource(ByVal _sql As String, ByVal cbx As ComboBox, ByVal sAll As String)
         ' Unbinds first so the members below are set before the new list is bound.
         cbx.DataSource = Nothing
-        Dim comboSource As New List(Of IntervalItem)
+        Dim comboSource As New List(Of ComboItem)
         Dim i As Integer
         ' The optional "all" entry carries an empty value so callers can tell it from a real row.
         If Not String.IsNullOrEmpty(sAll) Then
-            comboSource.Add(New IntervalItem() With {.Text = sAll, .Value = ""})
+            comboSource.Add(New ComboItem() With {.Text = sAll, .Value = ""})
         End If
 
         Dim _conn As New SqlConnection
@@ -175,7 +175,7 @@ Module _function
         If dataTable.Rows.Count > 0 Then
             For i = 0 To dataTable.Rows.Count - 1
                 ' The query's first column becomes the hidden value and the second the shown text.
-                comboSource.Add(New IntervalItem() With {.Text = dataTable.Rows(i).Item(1).ToString(), .Value = dataTable.Rows(i).Item(0).ToString()})
+                comboSource.Add(New ComboItem() With {.Text = dataTable.Rows(i).Item(1).ToString(), .Value = dataTable.Rows(i).Item(0).ToString()})
             Next
             dataTable.Dispose()
         End If
@@ -186,7 +186,7 @@ Module _function
             .DataSource = comboSource
         End With
     End Sub
-    Friend Class IntervalItem
+    Friend Class ComboItem
         Public Property Text As String
         Public Property Value As String
     End Class

@@ -14,7 +14,7 @@ Public Class fmBill
     ''' </summary>
     Dim condition As String = ""
 
-    Private Sub frmBillorder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ConnectDatabase()
 
         ' Runs before the user fields are filled, because resetForm clears every TextBox in
@@ -173,7 +173,7 @@ Public Class fmBill
         End Try
 
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
-        frmBillorder_Load(Me, New System.EventArgs)
+        frmBill_Load(Me, New System.EventArgs)
 
     End Sub
 
@@ -204,13 +204,13 @@ Public Class fmBill
                 End Try
             End If
 
-            frmBillorder_Load(Me, New System.EventArgs)
+            frmBill_Load(Me, New System.EventArgs)
 
         End If
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        frmBillorder_Load(Me, New System.EventArgs)
+        frmBill_Load(Me, New System.EventArgs)
     End Sub
 
 

@@ -34,7 +34,7 @@ Partial Class fmHome
         Me.menu6 = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu6_1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu6_2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.manu6_3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menu6_3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.menu7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.userbox = New System.Windows.Forms.Label()
         Me.MenuStrip1.SuspendLayout()
@@ -111,7 +111,7 @@ Partial Class fmHome
         '
         'menu6
         '
-        Me.menu6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menu6_1, Me.menu6_2, Me.manu6_3})
+        Me.menu6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menu6_1, Me.menu6_2, Me.menu6_3})
         Me.menu6.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.menu6.Image = My.Resources.Resources.Menu_report
         Me.menu6.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
@@ -131,11 +131,11 @@ Partial Class fmHome
         Me.menu6_2.Size = New System.Drawing.Size(317, 30)
         Me.menu6_2.Text = "รายงานราคาขายอาหารสัตว์"
         '
-        'manu6_3
+        'menu6_3
         '
-        Me.manu6_3.Name = "manu6_3"
-        Me.manu6_3.Size = New System.Drawing.Size(317, 30)
-        Me.manu6_3.Text = "รายงานกำไร"
+        Me.menu6_3.Name = "menu6_3"
+        Me.menu6_3.Size = New System.Drawing.Size(317, 30)
+        Me.menu6_3.Text = "รายงานกำไร"
         '
         'menu7
         '
@@ -192,6 +192,6 @@ Partial Class fmHome
     Friend WithEvents menu2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menu4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menu6_2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents manu6_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu6_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents userbox As Label
 End Class

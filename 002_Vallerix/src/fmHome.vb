@@ -1,10 +1,9 @@
 Public Class fmHome
 
     ''' <summary>
-    ''' The Handles clause, not the method name, decides which item this serves: it runs for menu1_3
-    ''' and opens fmUser.
+    ''' Runs for menu1_3 and opens fmUser.
     ''' </summary>
-    Private Sub menu1_1_Click(sender As Object, e As EventArgs) Handles menu1_3.Click
+    Private Sub menu1_3_Click(sender As Object, e As EventArgs) Handles menu1_3.Click
         _function.closeAllForm()
         Dim f As New fmUser
         ' MdiParent must be set before Show so the form opens inside this MDI container.
@@ -13,9 +12,9 @@ Public Class fmHome
     End Sub
 
     ''' <summary>
-    ''' Runs for menu1_1 and opens fmProduct, whatever the method name says.
+    ''' Runs for menu1_1 and opens fmProduct.
     ''' </summary>
-    Private Sub menu1_3_Click(sender As Object, e As EventArgs) Handles menu1_1.Click
+    Private Sub menu1_1_Click(sender As Object, e As EventArgs) Handles menu1_1.Click
         _function.closeAllForm()
         Dim f As New fmProduct
         f.MdiParent = Me
@@ -25,7 +24,7 @@ Public Class fmHome
     ''' <summary>
     ''' Runs for menu1_2 and opens fmProducttype.
     ''' </summary>
-    Private Sub menu1_4_Click(sender As Object, e As EventArgs) Handles menu1_2.Click
+    Private Sub menu1_2_Click(sender As Object, e As EventArgs) Handles menu1_2.Click
         _function.closeAllForm()
         Dim f As New fmProducttype
         f.MdiParent = Me
@@ -36,7 +35,7 @@ Public Class fmHome
     ''' Runs for menu7 (logout). fmLogin is shown before this form closes; answering No leaves
     ''' everything open.
     ''' </summary>
-    Private Sub menu4_Click(sender As Object, e As EventArgs) Handles menu7.Click
+    Private Sub menu7_Click(sender As Object, e As EventArgs) Handles menu7.Click
         If MessageBox.Show("คุณต้องการที่จะออกจากระบบหรือไม่", "ยืนยันข้อมูล", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
             fmLogin.Show()
             Me.Close()
@@ -63,7 +62,7 @@ Public Class fmHome
 
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles menu2.Click
+    Private Sub menu2_Click(sender As Object, e As EventArgs) Handles menu2.Click
         _function.closeAllForm()
         Dim f As New fmCustomer
         f.MdiParent = Me
@@ -74,7 +73,7 @@ Public Class fmHome
         _function.closeAllForm()
     End Sub
 
-    Private Sub menu3_1_Click(sender As Object, e As EventArgs) Handles menu6_1.Click
+    Private Sub menu6_1_Click(sender As Object, e As EventArgs) Handles menu6_1.Click
         _function.closeAllForm()
         Dim f As New rpCost
         f.MdiParent = Me
@@ -91,7 +90,7 @@ Public Class fmHome
         _function.closeAllForm()
     End Sub
 
-    Private Sub ขอมลการสงซอToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles menu6_2.Click
+    Private Sub menu6_2_Click(sender As Object, e As EventArgs) Handles menu6_2.Click
         _function.closeAllForm()
         Dim f As New repSale
         f.MdiParent = Me
@@ -115,7 +114,7 @@ Public Class fmHome
         _function.closeAllForm()
     End Sub
 
-    Private Sub menu4_Click_1(sender As Object, e As EventArgs) Handles menu4.Click
+    Private Sub menu4_Click(sender As Object, e As EventArgs) Handles menu4.Click
         _function.closeAllForm()
         Dim f As New fmOrder
         f.MdiParent = Me
@@ -137,7 +136,7 @@ Public Class fmHome
 
     End Sub
 
-    Private Sub manu6_3_Click(sender As Object, e As EventArgs) Handles manu6_3.Click
+    Private Sub menu6_3_Click(sender As Object, e As EventArgs) Handles menu6_3.Click
 
         _function.closeAllForm()
         Dim f As New RepGain

@@ -13,7 +13,7 @@ Public Class fmOrder
     Dim Sql As String
     Dim tr As SqlTransaction
 
-    Private Sub frmBillorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmOrder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ConnectDatabase()
         ' Must run before the login fields are filled, because resetForm blanks every TextBox in
         ' GroupBox5, including txtuser_name and the hidden txtadmin_id.
@@ -122,7 +122,7 @@ Public Class fmOrder
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
-        Dim oderId As String = txtorder_id.Text.Trim()
+        Dim orderId As String = txtorder_id.Text.Trim()
         Dim orderDate As Date = dtporder_date.Value
         Dim userId As String = txtadmin_id.Text.Trim()
         Dim orderTotal As String = txtsum_order_price.Text.Trim()
@@ -136,7 +136,7 @@ Public Class fmOrder
         End If
 
         ''เงื่อนไข
-        If String.IsNullOrEmpty(oderId) Then
+        If String.IsNullOrEmpty(orderId) Then
             MessageBox.Show("โปรดกรอก เลขที่ใบขาย")
         ElseIf String.IsNullOrEmpty(cusId) Then
             MessageBox.Show("โปรดกรอก ลูกค้า")
@@ -165,7 +165,7 @@ Public Class fmOrder
             cmd.Transaction = tr
 
             cmd.Parameters.Clear()
-            cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = oderId
+            cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = orderId
             cmd.Parameters.Add("@order_date", SqlDbType.DateTime).Value = orderDate
             cmd.Parameters.Add("@user_id", SqlDbType.NVarChar).Value = userId
             cmd.Parameters.Add("@cus_id", SqlDbType.Int).Value = cusId
@@ -176,8 +176,8 @@ Public Class fmOrder
                 cmd.ExecuteNonQuery()
 
                 ''delete old detail
-                If Not String.IsNullOrEmpty(oderId) Then
-                    deleteOrderDetail(oderId)
+                If Not String.IsNullOrEmpty(orderId) Then
+                    deleteOrderDetail(orderId)
                 End If
 
 
@@ -194,7 +194,7 @@ Public Class fmOrder
 
                     cmd.Parameters.Clear()
                     With dgd
-                        cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = oderId
+                        cmd.Parameters.Add("@order_id", SqlDbType.NVarChar).Value = orderId
                         ' Lines are renumbered 1, 2, 3… in grid order on every save.
                         cmd.Parameters.Add("@order_item", SqlDbType.Int).Value = (i + 1)
                         cmd.Parameters.Add("@prod_id", SqlDbType.Int).Value = .Item("prod_id", i).Value
@@ -220,7 +220,7 @@ Public Class fmOrder
             MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
             ' Reloading resets the fields, takes a new order ID, refreshes the list and rebinds
             ' the combo boxes.
-            frmBillorder_Load(Me, New System.EventArgs)
+            frmOrder_Load(Me, New System.EventArgs)
 
         End If
 
@@ -256,7 +256,7 @@ Public Class fmOrder
 
             End If
             ' refeesh
-            frmBillorder_Load(Me, New System.EventArgs)
+            frmOrder_Load(Me, New System.EventArgs)
 
         End If
 
@@ -278,7 +278,7 @@ Public Class fmOrder
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         ' refeesh
-        frmBillorder_Load(Me, New System.EventArgs)
+        frmOrder_Load(Me, New System.EventArgs)
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
@@ -521,19 +521,19 @@ Public Class fmOrder
 
     End Sub
 
-    Private Sub txtorders_materials_price_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtorder_unitprice.KeyPress
+    Private Sub txtorder_unitprice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtorder_unitprice.KeyPress
         checkNumberFloat(e)
     End Sub
 
-    Private Sub txtorders_materials_price_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtorder_unitprice.KeyUp
+    Private Sub txtorder_unitprice_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtorder_unitprice.KeyUp
         sumItem()
     End Sub
 
-    Private Sub txtorders_materials_price_total_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtorder_price.KeyPress
+    Private Sub txtorder_price_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtorder_price.KeyPress
         checkNumberFloat(e)
     End Sub
 
-    Private Sub txtorders_materials_amount_ValueChanged(sender As Object, e As EventArgs) Handles txtorder_amount.ValueChanged
+    Private Sub txtorder_amount_ValueChanged(sender As Object, e As EventArgs) Handles txtorder_amount.ValueChanged
         sumItem()
     End Sub
 

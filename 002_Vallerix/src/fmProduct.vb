@@ -186,16 +186,16 @@ Public Class fmProduct
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' Closing this form then opens the main menu as a child of fmHome.
         Me.Close()
-        Dim objfmProductType As New fmIndex
-        objfmProductType.MdiParent = My.Forms.fmHome
-        objfmProductType.Show()
+        Dim objfmIndex As New fmIndex
+        objfmIndex.MdiParent = My.Forms.fmHome
+        objfmIndex.Show()
     End Sub
 
 
     ''' <summary>
     ''' Price and cost keystrokes both pass through checkNumberFloat.
     ''' </summary>
-    Private Sub txtproduct_price_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtprod_price.KeyPress
+    Private Sub txtprod_price_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtprod_price.KeyPress
         _function.checkNumberFloat(e)
     End Sub
 

@@ -12,7 +12,7 @@ Public Class fmUser
         frm.Show()
     End Sub
 
-    Private Sub frmAdmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ConnectDatabase()
         resetForm()
         searchData("")
@@ -122,7 +122,7 @@ Public Class fmUser
 
         cmd.ExecuteNonQuery()
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
-        Call frmAdmin_Load(Me, New System.EventArgs)
+        Call frmUser_Load(Me, New System.EventArgs)
     End Sub
 
     Private Sub dgdData_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgdData.CellClick
@@ -179,12 +179,12 @@ Public Class fmUser
                     MessageBox.Show(ex.Message)
                 End Try
             End If
-            Call frmAdmin_Load(Me, New System.EventArgs)
+            Call frmUser_Load(Me, New System.EventArgs)
         End If
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-        Call frmAdmin_Load(Me, New System.EventArgs)
+        Call frmUser_Load(Me, New System.EventArgs)
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
@@ -192,7 +192,7 @@ Public Class fmUser
         searchData(keyword)
     End Sub
 
-    Private Sub txtadmin_card_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtid_card.KeyPress
+    Private Sub txtid_card_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtid_card.KeyPress
         checkNumber(e)
     End Sub
 

@@ -11,7 +11,7 @@ Public Class rpBill
     End Sub
 
 
-    Private Sub repSaledetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rpBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ConnectDatabase()
         searchData("")
     End Sub

@@ -12,7 +12,7 @@ Public Class rpCost
     ''' </summary>
     Protected reportFile As String = "\reportCost.rdlc"
 
-    Private Sub repSale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rpCost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The queries below need the connection opened here.
         Call ConnectDatabase()
         ' Runs before the first search so both dates start blank and the first listing has no date

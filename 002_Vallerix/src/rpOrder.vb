@@ -11,7 +11,7 @@ Public Class rpOrder
         InitializeComponent()
         id = param1
     End Sub
-    Private Sub repSaledetail_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub rpOrder_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ConnectDatabase()
         searchData("")
     End Sub

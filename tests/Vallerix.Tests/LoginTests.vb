@@ -39,7 +39,7 @@ Public Class LoginTests
                        {home.menu1_3, GetType(fmUser)}, {home.menu2, GetType(fmCustomer)},
                        {home.menu4, GetType(fmOrder)}, {home.menu5, GetType(fmBill)},
                        {home.menu6_1, GetType(rpCost)}, {home.menu6_2, GetType(repSale)},
-                       {home.manu6_3, GetType(RepGain)}}
+                       {home.menu6_3, GetType(RepGain)}}
                    For Each menu In menus
                        menu.Key.PerformClick()
                        Assert.Equal(menu.Value, home.MdiChildren.Single(Function(f) Not f.IsDisposed).GetType())

@@ -95,6 +95,6 @@ Public Class ReportTests
     <Fact>
     Public Sub ProfitReport()
         Assert.Equal(Expected("R-1|05/03/2026|ลูกค้าR-1|ประเภทR-1|1,000.00|600.00|400.00", "R-2|10/04/2026|ลูกค้าR-2|ประเภทR-2|500.00|450.00|50.00"),
-                     Filtered(Of RepGain)(Function(h) h.manu6_3))
+                     Filtered(Of RepGain)(Function(h) h.menu6_3))
     End Sub
 End Class
