@@ -265,7 +265,7 @@ Module _function
         Dim aNumText(10) As String
         Dim aPos(6) As String
         Dim sText As String
-        Dim z, k As Integer
+        Dim k As Integer
         Dim i, nLenNumber As Integer
         Dim sData, sTemp As String
 

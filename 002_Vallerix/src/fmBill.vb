@@ -79,8 +79,6 @@ Public Class fmBill
             End If
         Next
 
-        Dim _date As Date = Now
-        Dim yearThai As String = _date.Year.ToString.Substring(2, 2)
         txtbill_id.Text = GenID()
 
 
@@ -261,8 +259,6 @@ Public Class fmBill
             dtpbill_end.Value = CDate(row("bill_end"))
             ' Total shown comes from vbill, replacing whatever get_orders computed during loading.
             txtsum_bill_price.Text = FormatNumber(dt.Rows(0).Item("sum_bill_price"), 2)
-
-            row = Nothing
         End If
 
     End Sub

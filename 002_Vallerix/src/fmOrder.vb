@@ -96,7 +96,6 @@ Public Class fmOrder
             End If
         Next
 
-        Dim YearName As String = Now.Year.ToString().Substring(2, 2)
         txtorder_id.Text = GenID()
 
         btnDel.Enabled = False
@@ -182,7 +181,6 @@ Public Class fmOrder
 
 
                 '---------------------orders_detail---------------------------------------------
-                Dim wHasError As Boolean = Nothing
                 For i As Integer = 0 To dgd.Rows.Count - 1
                     Sql = "INSERT INTO orders_detail(order_id,order_item,prod_id,order_amount,order_unitprice,order_price) "
                     Sql &= "values (@order_id,@order_item,@prod_id,@order_amount,@order_unitprice,@order_price) "
@@ -471,7 +469,7 @@ Public Class fmOrder
         Dim uid As Object = dgdData.Item("order_id", index).Value
 
         ''order
-        Dim wsql As Object = "SELECT * FROM vorders where convert(varchar,order_id)=@order_id"
+        Dim wsql As String = "SELECT * FROM vorders where convert(varchar,order_id)=@order_id"
         Dim wDa As SqlDataAdapter = New SqlDataAdapter(wsql, _conn)
         wDa.SelectCommand.Parameters.AddWithValue("@order_id", Convert.ToString(uid))
         Dim wDt As DataTable = New DataTable

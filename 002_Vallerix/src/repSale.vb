@@ -38,13 +38,13 @@ Public Class repSale
             ' Converting to date drops the time, so a bill at any hour on the end day still
             ' matches.
             sqlSearch = sqlSearch & " and (convert(date,bill_date) >= @datestart ) "
-            sqlParams.Add(New SqlParameter("@datestart", CStr(dateInsql(dtpstart.Value))))
+            sqlParams.Add(New SqlParameter("@datestart", dateInsql(dtpstart.Value)))
             paramFilter = paramFilter & " ตั้งแต่วันที่ " & dtpstart.Value.Date()
         End If
 
         If dtpend.Format <> DateTimePickerFormat.Custom Then
             sqlSearch = sqlSearch & " and (convert(date,bill_date) <= @dateend ) "
-            sqlParams.Add(New SqlParameter("@dateend", CStr(dateInsql(dtpend.Value))))
+            sqlParams.Add(New SqlParameter("@dateend", dateInsql(dtpend.Value)))
             paramFilter = paramFilter & " ถึงวันที่ " & dtpend.Value.Date()
         End If
         If Not String.IsNullOrEmpty(cbxcus_id.SelectedValue) Then
