@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Vallerix
 
-''' <summary>Jobs 4 to 7: product types, products, user accounts and customers.</summary>
+''' <summary>Product types, products, user accounts and customers.</summary>
 Public Class DataScreenTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
     Private Const AskDelete As String = "คุณต้องการที่จะลบข้อมูลหรือไม่"

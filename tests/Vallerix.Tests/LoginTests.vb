@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Vallerix
 
-''' <summary>Jobs 1 to 3: log in, the main window, log out.</summary>
+''' <summary>Log in, the main window, log out.</summary>
 Public Class LoginTests
     Public Sub New()
         StartDatabase()

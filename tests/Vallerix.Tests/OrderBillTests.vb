@@ -1,7 +1,7 @@
 Imports Xunit
 Imports Vallerix
 
-''' <summary>Jobs 8 to 11: delivery notes and receipts, and their prints.</summary>
+''' <summary>Delivery notes and receipts, and their prints.</summary>
 Public Class OrderBillTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
     Private Const AskDelete As String = "คุณต้องการที่จะลบข้อมูลหรือไม่"

@@ -2,8 +2,7 @@ Imports Xunit
 Imports Vallerix
 
 ''' <summary>
-''' Jobs 12 to 14: the cost, sales and profit reports over the receipts, with each filter alone
-''' and all empty.
+''' The cost, sales and profit reports over the receipts, with each filter alone and all empty.
 ''' </summary>
 Public Class ReportTests
     Private Shared ready As Boolean
