@@ -5,9 +5,9 @@ Public Class rpBill
     Private tr As SqlTransaction
     Private id As String
 
-    Sub New(ByVal param1 As String)
+    Sub New(ByVal bill_id As String)
         InitializeComponent()
-        id = param1
+        id = bill_id
     End Sub
 
 

@@ -7,9 +7,9 @@ Public Class rpOrder
     Dim Sql As String
     Dim tr As SqlTransaction
     Dim id As String
-    Public Sub New(ByVal param1 As String)
+    Public Sub New(ByVal order_id As String)
         InitializeComponent()
-        id = param1
+        id = order_id
     End Sub
     Private Sub rpOrder_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ConnectDatabase()
